@@ -32,17 +32,15 @@ Public Class Form1Tests
         Return CType(field.GetValue(form), RectangleShape).BackStyle
     End Function
 
-    Private Shared Function Rows(ByVal form As Form1) As String
+    ' The row labels, joined as the list is, and the list in TextBox1 both read expected.
+    Private Shared Sub AssertRows(ByVal form As Form1, ByVal expected As String)
         Dim labels As New List(Of String)
         For row = 1 To 8
             labels.Add(form.Controls("Label" & row).Text)
         Next
-        Return String.Join(", ", labels)
-    End Function
-
-    Private Shared Function List(ByVal form As Form1) As String
-        Return form.Controls("TextBox1").Text
-    End Function
+        Assert.Equal(expected, String.Join(", ", labels))
+        Assert.Equal(expected, form.Controls("TextBox1").Text)
+    End Sub
 
     Private Shared Sub AssertEveryCell(ByVal form As Form1, ByVal style As Integer)
         For n = 1 To 40
@@ -55,8 +53,7 @@ Public Class Form1Tests
         Using form = Open()
             Assert.Equal("CYBEZA LCD Konverter", form.Text)
             AssertEveryCell(form, 0)
-            Assert.Equal(AllZero, Rows(form))
-            Assert.Equal(AllZero, List(form))
+            AssertRows(form, AllZero)
             Assert.NotNull(CType(form.Controls("PictureBox1"), PictureBox).Image)
         End Using
     End Sub
@@ -69,8 +66,7 @@ Public Class Form1Tests
             ClickCell(form, 4)
             Assert.Equal(1, Cell(form, 1))
             Assert.Equal(0, Cell(form, 2))
-            Assert.Equal("0x16", form.Controls("Label1").Text)
-            Assert.Equal("0x16, 0x00, 0x00, 0x00, 0x00, 0x00, 0x00, 0x00", List(form))
+            AssertRows(form, "0x16, 0x00, 0x00, 0x00, 0x00, 0x00, 0x00, 0x00")
         End Using
     End Sub
 
@@ -80,8 +76,7 @@ Public Class Form1Tests
             Press(form, "Button2")
             Press(form, "Button1")
             AssertEveryCell(form, 0)
-            Assert.Equal(AllZero, Rows(form))
-            Assert.Equal(AllZero, List(form))
+            AssertRows(form, AllZero)
         End Using
     End Sub
 
@@ -90,9 +85,7 @@ Public Class Form1Tests
         Using form = Open()
             Press(form, "Button2")
             AssertEveryCell(form, 1)
-            Dim full = "0x1F, 0x1F, 0x1F, 0x1F, 0x1F, 0x1F, 0x1F, 0x1F"
-            Assert.Equal(full, Rows(form))
-            Assert.Equal(full, List(form))
+            AssertRows(form, "0x1F, 0x1F, 0x1F, 0x1F, 0x1F, 0x1F, 0x1F, 0x1F")
         End Using
     End Sub
 
@@ -105,11 +98,9 @@ Public Class Form1Tests
             Press(form, "Button3")
             Assert.Equal(0, Cell(form, 1))
             Assert.Equal(1, Cell(form, 2))
-            Dim inverted = "0x09, 0x1F, 0x1F, 0x1F, 0x1F, 0x1F, 0x1F, 0x1F"
-            Assert.Equal(inverted, Rows(form))
-            Assert.Equal(inverted, List(form))
+            AssertRows(form, "0x09, 0x1F, 0x1F, 0x1F, 0x1F, 0x1F, 0x1F, 0x1F")
             Press(form, "Button3")
-            Assert.Equal("0x16, 0x00, 0x00, 0x00, 0x00, 0x00, 0x00, 0x00", List(form))
+            AssertRows(form, "0x16, 0x00, 0x00, 0x00, 0x00, 0x00, 0x00, 0x00")
         End Using
     End Sub
 
@@ -137,8 +128,7 @@ Public Class Form1Tests
                     expected(row) = "0x00"
                 Next
                 expected((n - 1) \ 5) = "0x" & (&H10 >> ((n - 1) Mod 5)).ToString("X2")
-                Assert.Equal(String.Join(", ", expected), Rows(form))
-                Assert.Equal(String.Join(", ", expected), List(form))
+                AssertRows(form, String.Join(", ", expected))
             Next
         End Using
     End Sub
@@ -149,8 +139,7 @@ Public Class Form1Tests
             ClickCell(form, 7)
             ClickCell(form, 7)
             Assert.Equal(0, Cell(form, 7))
-            Assert.Equal(AllZero, Rows(form))
-            Assert.Equal(AllZero, List(form))
+            AssertRows(form, AllZero)
         End Using
     End Sub
 
@@ -160,7 +149,7 @@ Public Class Form1Tests
             ClickAt(form, 62, 23)
             ClickAt(form, 51, 34)
             AssertEveryCell(form, 0)
-            Assert.Equal(AllZero, List(form))
+            AssertRows(form, AllZero)
         End Using
     End Sub
 End Class
