@@ -59,7 +59,6 @@ Public Class ShapeCollection
             shape.Parent = owner
             Items.Add(shape)
         Next
-        owner.Invalidate()
     End Sub
 End Class
 
