@@ -59,6 +59,7 @@ Public Class ShapeCollection
             shape.Parent = owner
             Items.Add(shape)
         Next
+        owner.Invalidate()
     End Sub
 End Class
 
